@@ -1,0 +1,70 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents B_BigDist As System.Windows.Forms.Button
+    Friend WithEvents DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TimeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents P_Test As System.Windows.Forms.Panel
+    Friend WithEvents P_Eng As System.Windows.Forms.Panel
+    Friend WithEvents CB_Product As System.Windows.Forms.ComboBox
+    Friend WithEvents I2000SWDataSet As I2000SWR.I2000SWDataSet
+    Friend WithEvents ProductQueryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Product_QueryTableAdapter As I2000SWR.I2000SWDataSetTableAdapters.Product_QueryTableAdapter
+    Friend WithEvents B_LoadSet As System.Windows.Forms.Button
+    Friend WithEvents B_LoadDef As System.Windows.Forms.Button
+    Public WithEvents B_SendTest As System.Windows.Forms.Button
+    Friend WithEvents B_SetupParm As System.Windows.Forms.Button
+    Friend WithEvents CBX_FinalTest As System.Windows.Forms.CheckBox
+    Friend WithEvents B_PotTest As System.Windows.Forms.Button
+
+    Friend WithEvents L_Comments As System.Windows.Forms.Label
+    Friend WithEvents B_Defaults As System.Windows.Forms.Button
+    Friend WithEvents B_LowTest As System.Windows.Forms.Button
+    Friend WithEvents B_HighTest As System.Windows.Forms.Button
+
+    Public WithEvents TB_SetupType As System.Windows.Forms.TextBox
+    Friend WithEvents P_SenLoaded As System.Windows.Forms.Panel
+    Friend WithEvents CBX_IRU2005 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents CB_Trip1Type As System.Windows.Forms.ComboBox
+    Friend WithEvents CB_Trip2Type As System.Windows.Forms.ComboBox
+    Friend WithEvents TB_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents TB_TX As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents P_TXRX As System.Windows.Forms.Panel
+    Friend WithEvents RTB_RX As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_LoadParameters As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_SaveParamters As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Exit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents P_About As System.Windows.Forms.Panel
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents PB_About As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents B_About As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents CB_ENG_Model As System.Windows.Forms.ComboBox
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_QuickStart As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_About As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents P_QuickStart As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents B_CloseQSG As System.Windows.Forms.Button
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents P_Wiring As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+End Class
