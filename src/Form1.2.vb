@@ -363,7 +363,6 @@ Partial Public Class Form1
                     .DataBits = CInt(8)
                     .StopBits = StopBits.One
                     .Handshake = Handshake.None
-                    .ReceivedBytesThreshold = CInt(7)
                 End With
                 Try
                     SerialPort1.Open()

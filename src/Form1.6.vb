@@ -1,5 +1,5 @@
 Imports System.IO.Ports
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
@@ -568,16 +568,16 @@ Partial Public Class Form1
             Dim ts As Integer = 1
             Dim w As Integer = 0
             Dim myparmamount As String = Nothing
-            Dim mycon As OleDb.OleDbConnection = Nothing
+            Dim mycon As Odbc.OdbcConnection = Nothing
             Try
 
-                mycon = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatabaseLoc)
+                mycon = New Odbc.OdbcConnection("Driver=SQLite3;Database=" & DatabaseLoc)
                 ' SelectedValue is converted to Int32 before it is placed in the query text. A
                 ' Nothing value becomes 0, and a non-numeric value throws, which is caught below.
                 Dim str1 As String = "Select * FROM Product WHERE ProductID = " & Convert.ToInt32(CB_Product.SelectedValue)
-                Dim mycmd1 As New OleDbCommand(str1, mycon)
+                Dim mycmd1 As New OdbcCommand(str1, mycon)
                 mycon.Open()
-                Dim myreader1 As OleDbDataReader = mycmd1.ExecuteReader
+                Dim myreader1 As OdbcDataReader = mycmd1.ExecuteReader
                 ' Each row overwrites parm from index 0. If several rows match, the last one wins.
                 ' If none match, parm keeps the previous product's values.
                 While myreader1.Read

@@ -177,7 +177,6 @@ Partial Class Form1
         '
         'SerialPort1
         '
-        Me.SerialPort1.ReceivedBytesThreshold = 14
         '
         'CB_CommPort
         '
