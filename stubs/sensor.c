@@ -8,7 +8,7 @@
 /* value[code] holds the setting that the odd read code answers; one-byte settings sit in the
    high byte, as the program sends them. */
 static uint16_t value[64];
-static int distance_counts, temperature;
+static int distance_counts, temperature, model_number;
 
 /* The settings at start and after a reset: read code and value. */
 static const uint16_t start[][2] = {
@@ -30,7 +30,7 @@ static const uint16_t start[][2] = {
     { 37, 1 << 8 },     /* units: feet */
     { 39, 800 },        /* 4 mA calibration */
     { 41, 4000 },       /* 20 mA calibration */
-    { 47, 20 << 8 },    /* set noise threshold; model number 0 in the low byte */
+    { 47, 20 << 8 },    /* set noise threshold; the model number goes in the low byte */
     { 49, 1524 },       /* trip 1 distance, 5 ft */
     { 51, 305 },        /* trip 1 window */
     { 53, 0 },          /* trip 1 type: Near */
@@ -45,12 +45,14 @@ static void reset(void)
     memset(value, 0, sizeof value);
     for (unsigned i = 0; i < SETTINGS; i++)
         value[start[i][0]] = start[i][1];
+    value[47] |= (uint16_t)model_number;
 }
 
-void sensor_init(int distance, int celsius)
+void sensor_init(int distance, int celsius, int model)
 {
     distance_counts = distance;
     temperature = celsius;
+    model_number = model & 0xFF;
     reset();
 }
 

@@ -8,8 +8,9 @@
 
 #include <stdint.h>
 
-/* Distance in counts (one count is one millimetre) and temperature in degrees C. */
-void sensor_init(int distance, int celsius);
+/* Distance in counts (one count is one millimetre), temperature in degrees C, and the model
+   number that the reply to 47 carries. */
+void sensor_init(int distance, int celsius, int model);
 
 /*
  * Takes one command frame (170, address, command, high, low, 85) and writes the reply frames

@@ -2,11 +2,11 @@
  * Stand-in for the sensor on an RS-232 port (a stub, not the device): serves the sensor of
  * sensor.c on a pseudo-terminal and links the terminal where Mono's port list finds it.
  *
- *   serialsensor LINK DISTANCE CELSIUS [silent]
+ *   serialsensor LINK DISTANCE CELSIUS [MODEL [silent]]
  *
  * LINK is the path to create (such as /dev/ttyUSB0), DISTANCE the distance in counts (one count
- * is one millimetre), CELSIUS the temperature. With "silent" it reads the commands and answers
- * none, as a port with nothing behind it.
+ * is one millimetre), CELSIUS the temperature, MODEL the model number (0 by default). With
+ * "silent" it reads the commands and answers none, as a port with nothing behind it.
  */
 #define _DEFAULT_SOURCE
 #define _XOPEN_SOURCE 600
@@ -31,12 +31,12 @@ static void finish(int sig)
 int main(int argc, char **argv)
 {
     if (argc < 4) {
-        fprintf(stderr, "usage: %s LINK DISTANCE CELSIUS [silent]\n", argv[0]);
+        fprintf(stderr, "usage: %s LINK DISTANCE CELSIUS [MODEL [silent]]\n", argv[0]);
         return 2;
     }
     link_path = argv[1];
-    int silent = argc > 4 && strcmp(argv[4], "silent") == 0;
-    sensor_init(atoi(argv[2]), atoi(argv[3]));
+    int silent = argc > 5 && strcmp(argv[5], "silent") == 0;
+    sensor_init(atoi(argv[2]), atoi(argv[3]), argc > 4 ? atoi(argv[4]) : 0);
 
     int master = posix_openpt(O_RDWR | O_NOCTTY);
     if (master < 0 || grantpt(master) || unlockpt(master)) {

@@ -1,25 +1,66 @@
 Imports System.Reflection
+Imports I2000SWR
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Starts Form1 as the program does, with its cfg file in a folder of its own, and drives it.
+''' Starts Form1 as the program does, with its cfg file in a folder of its own and the sensor
+''' stand-in on a serial port, and drives it.
 ''' </summary>
 Public Module Sensor
 
+    Private ReadOnly StubBuild As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "build"))
+
+    ''' <summary>The texts of the message boxes that Pump closed.</summary>
+    Public ReadOnly MessageBoxes As New List(Of String)
+
+    ''' <summary>
+    ''' Starts the sensor stand-in on the serial port link, as start.sh does.
+    ''' </summary>
+    Public Function StartSensor(ByVal link As String, Optional ByVal distance As Integer = 1524, Optional ByVal model As Integer = 0, Optional ByVal silent As Boolean = False) As Process
+        Dim p = Process.Start(New ProcessStartInfo(Path.Combine(StubBuild, "serialsensor"), link & " " & distance & " 25 " & model & If(silent, " silent", "")) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        p.StandardOutput.ReadLine()
+        Return p
+    End Function
+
+    Public Sub StopSensor(ByVal p As Process)
+        p.Kill()
+        p.WaitForExit()
+    End Sub
+
     ''' <summary>
     ''' Writes the cfg lines (when given) into a new UserProfile folder, then creates and shows
-    ''' Form1, which runs Form1_Load.
+    ''' Form1, which runs Form1_Load. Module1 starts as in a new process.
     ''' </summary>
-    Public Function StartForm(ByRef profile As String, ByVal ParamArray cfg() As String) As I2000SWR.Form1
+    Public Function StartForm(ByRef profile As String, ByVal ParamArray cfg() As String) As Form1
         profile = Path.Combine(Path.GetTempPath(), "i2000swr-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(profile)
         If cfg.Length > 0 Then File.WriteAllLines(Path.Combine(profile, "I2000SWR.cfg"), cfg)
         Environment.SetEnvironmentVariable("UserProfile", profile)
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-        Dim f As New I2000SWR.Form1()
+        commerror = 0 : CheckData = 0 : IruModel = 0 : TempCF = 0 : commtest = 0 : SendFlg = 0 : RecFlg = 0
+        Array.Clear(recgood, 0, recgood.Length)
+        MessageBoxes.Clear()
+        If closer Is Nothing Then
+            closer = New Timer With {.Interval = 50}
+            AddHandler closer.Tick, AddressOf CloseMessageBoxes
+        End If
+        closer.Start()
+        Dim f As New Form1()
         f.Show()
         Pump(100)
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Starts Form1 on the serial port link (USB off) and waits until it has received the
+    ''' parameters by itself.
+    ''' </summary>
+    Public Function StartOnPort(ByVal link As String, Optional ByVal engTest As String = "0") As Form1
+        Dim profile As String = Nothing
+        Dim index = Array.IndexOf(IO.Ports.SerialPort.GetPortNames(), link)
+        Dim f = StartForm(profile, "False", CStr(index), engTest, "565", "583")
+        Assert.True(WaitFor(Function() f.TB_MaxDist.Text <> "" And f.TB_Trip2Type.Text <> "", 20000), "no parameters received")
         Return f
     End Function
 
@@ -27,11 +68,27 @@ Public Module Sensor
     ''' Lets the form's timer and events run for ms milliseconds.
     ''' </summary>
     Public Sub Pump(ByVal ms As Integer)
+        WaitFor(Function() False, ms)
+    End Sub
+
+    Public Function WaitFor(ByVal condition As Func(Of Boolean), ByVal ms As Integer) As Boolean
         Dim until As Date = Now.AddMilliseconds(ms)
         Do
             Application.DoEvents()
+            If condition() Then Return True
             Threading.Thread.Sleep(10)
         Loop While Now < until
+        Return False
+    End Function
+
+    ' A message box runs its own loop; this timer's ticks go on in it and close the box.
+    Private closer As Timer
+
+    Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+            MessageBoxes.Add(String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & box.Text)
+            box.Close()
+        Next
     End Sub
 
     ''' <summary>
