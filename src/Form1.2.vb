@@ -323,7 +323,8 @@ Partial Public Class Form1
             ' CommData must be able to hold that many bytes.
             DelayMilSec(120)                             ' Pause the transmission to allow for the receive of data by I2000SW
             Bytenumber = SerialPort1.BytesToRead                ' Get all the return values
-            BytesRead = SerialPort1.Read(CommData, 0, Bytenumber) 'Temporarily read each byte of received serial info too buffer
+            ' Mono's Read waits for a byte even when asked for none, so nothing is read when none came.
+            If Bytenumber > 0 Then BytesRead = SerialPort1.Read(CommData, 0, Bytenumber) 'Temporarily read each byte of received serial info too buffer
             Call ProcessData()               ' Call Function to process bytes
 
         End If

@@ -60,7 +60,7 @@ Public Module Sensor
         Dim profile As String = Nothing
         Dim index = Array.IndexOf(IO.Ports.SerialPort.GetPortNames(), link)
         Dim f = StartForm(profile, "False", CStr(index), engTest, "565", "583")
-        Assert.True(WaitFor(Function() f.TB_MaxDist.Text <> "" And f.TB_Trip2Type.Text <> "", 20000), "no parameters received")
+        Assert.True(WaitFor(Function() f.checkrec() = 0, 20000), "no parameters received")
         Return f
     End Function
 
@@ -86,7 +86,9 @@ Public Module Sensor
 
     Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
-            MessageBoxes.Add(String.Join(" ", box.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & box.Text)
+            ' Mono's message box draws its text itself and keeps it in a field.
+            Dim texts = box.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(box)))
+            MessageBoxes.Add(String.Join(" ", texts) & " " & box.Text)
             box.Close()
         Next
     End Sub
