@@ -234,7 +234,7 @@ Partial Public Class Form1
 
         Try
             ' Any failure (missing file, fewer than 26 lines, non-numeric unit or trip type) is
-            ' swallowed by the empty Catch. Boxes read before the failure keep their new text and
+            ' swallowed by the Catch. Boxes read before the failure keep their new text and
             ' the rest keep their old text.
             FileOpen(1, fn, OpenMode.Input)
             TB_Units.Text = LineInput(1)
@@ -277,6 +277,8 @@ Partial Public Class Form1
             CB_Trip1Type.SelectedIndex = TB_Trip1Type.Text
             CB_Trip2Type.SelectedIndex = TB_Trip2Type.Text
         Catch
+            ' A short file fails before FileClose above; left open, it would stop every later load.
+            FileClose(1)
         End Try
     End Sub
 #End Region
