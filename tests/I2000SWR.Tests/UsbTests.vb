@@ -46,6 +46,11 @@ Public Class UsbTests
             Assert.True(WaitFor(Function() f.TB_Milliamp.Text.StartsWith("Voltage") And f.L_Autosen.Text.StartsWith("Signal"), 15000), f.TB_Milliamp.Text)
             Assert.Equal({"Distance = 6.56 feet", "Temperature =  30 C°", "Voltage = 1.16 VDC", "Trip1 Off", "Trip2 On"},
                          {f.TB_Distance.Text, f.TB_Temperature.Text, f.TB_Milliamp.Text, f.L_Trip1onoff.Text, f.L_Trip2onoff.Text})
+            ' Comm-test mode (11 clicks on the logo) shows the frames in hex.
+            For i = 1 To 11
+                Click(f.PictureBox1)
+            Next
+            Assert.True(WaitFor(Function() f.TB_TX.Text = "AA 0 2C 0 0 55" And f.RTB_RX.Text.Contains("AA  00  2C  07  D0  46  55"), 3000), f.TB_TX.Text & "|" & f.RTB_RX.Text)
         Finally
             Finish(f)
         End Try
