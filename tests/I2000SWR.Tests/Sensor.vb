@@ -23,8 +23,9 @@ Public Module Sensor
         Return p
     End Function
 
+    ''' <summary>Ends the stand-in with SIGTERM, on which it removes its link.</summary>
     Public Sub StopSensor(ByVal p As Process)
-        p.Kill()
+        Process.Start("kill", CStr(p.Id)).WaitForExit()
         p.WaitForExit()
     End Sub
 
