@@ -56,7 +56,7 @@ Public Class DatabaseTests
     <Fact>
     Public Sub TestStepsLoadTheirValuesShowTheInstructionsAndSend()
         Dim sensor = StartSensor("/dev/ttyUSB11", model:=15)
-        Dim f = StartWithProduct("Test", "IRU-6429", CStr(Array.IndexOf(IO.Ports.SerialPort.GetPortNames(), "/dev/ttyUSB11")))
+        Dim f = StartWithProduct("Test", "IRU-6429", PortIndex("/dev/ttyUSB11"))
         Try
             Assert.True(WaitFor(Function() f.checkrec() = 0, 20000), "no parameters received")
             f.B_LowTest.PerformClick()

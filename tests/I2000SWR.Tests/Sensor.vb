@@ -60,8 +60,7 @@ Public Module Sensor
     ''' </summary>
     Public Function StartOnPort(ByVal link As String, Optional ByVal engTest As String = "0") As Form1
         Dim profile As String = Nothing
-        Dim index = Array.IndexOf(IO.Ports.SerialPort.GetPortNames(), link)
-        Dim f = StartForm(profile, "False", CStr(index), engTest, "565", "583")
+        Dim f = StartForm(profile, "False", PortIndex(link), engTest, "565", "583")
         Assert.True(WaitFor(Function() f.checkrec() = 0, 20000), "no parameters received")
         Return f
     End Function
@@ -96,10 +95,23 @@ Public Module Sensor
     End Sub
 
     ''' <summary>
-    ''' Clicks a control that has no PerformClick, such as a label.
+    ''' Clicks or double-clicks a control that has no PerformClick, such as a label.
     ''' </summary>
     Public Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        Raise(c, "OnClick")
     End Sub
+
+    Public Sub DoubleClick(ByVal c As Control)
+        Raise(c, "OnDoubleClick")
+    End Sub
+
+    Private Sub Raise(ByVal c As Control, ByVal onEvent As String)
+        GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The port list index of a serial port link, as the cfg file keeps it.</summary>
+    Public Function PortIndex(ByVal link As String) As String
+        Return CStr(Array.IndexOf(IO.Ports.SerialPort.GetPortNames(), link))
+    End Function
 
 End Module

@@ -67,7 +67,7 @@ Public Class SerialTests
             Assert.Equal("12", f.TB_ViewNoise.Text)
             Assert.Equal("Trip1 Off", f.L_Trip1onoff.Text)
             Assert.Equal("Trip2 On", f.L_Trip2onoff.Text)
-            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TB_Temperature, New Object() {EventArgs.Empty})
+            DoubleClick(f.TB_Temperature)
             Assert.True(WaitFor(Function() f.TB_Temperature.Text = "Temperature =  77 F°", 3000), f.TB_Temperature.Text)
         Finally
             f.Dispose()
@@ -133,7 +133,7 @@ Public Class SerialTests
     Public Sub APortWhereNothingAnswersShowsACommunicationError()
         Dim profile As String = Nothing
         Dim sensor = StartSensor("/dev/ttyUSB10", silent:=True)
-        Dim f = StartForm(profile, "False", CStr(Array.IndexOf(IO.Ports.SerialPort.GetPortNames(), "/dev/ttyUSB10")), "0", "565", "583")
+        Dim f = StartForm(profile, "False", PortIndex("/dev/ttyUSB10"), "0", "565", "583")
         Try
             Assert.True(WaitFor(Function() f.TB_Message.Text = "Communication Error!!!", 8000), f.TB_Message.Text)
         Finally
