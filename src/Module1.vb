@@ -13,7 +13,8 @@ Public Module Module1
     ' The product database file; the setting I2000SWConnectionString names the same file.
     Public DatabaseLoc As String = "I2000SW.db"
 
-    Public CommData(511) As Byte
+    ' Holds all that arrives between two reads: the answers of several queued sends and a receive-all.
+    Public CommData(4095) As Byte
     Public moderec(6) As Integer
     Public mode(59) As Integer
     Public recgood(63) As Integer

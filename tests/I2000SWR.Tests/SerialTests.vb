@@ -111,6 +111,23 @@ Public Class SerialTests
     End Sub
 
     <Fact>
+    Public Sub ASecondSendBeforeTheFirstAnswersAreReadStillReceives()
+        Dim sensor = StartSensor("/dev/ttyUSB12")
+        Dim f = StartOnPort("/dev/ttyUSB12")
+        Try
+            For sends As Integer = 1 To 2
+                f.TB_Sensitivity.Text = "64"
+                f.B_Send.PerformClick()
+                Assert.True(WaitFor(Function() SendFlg = 0, 5000))
+            Next
+            Assert.True(WaitFor(Function() f.TB_Sensitivity.Text = "64", 20000), f.TB_Sensitivity.Text)
+        Finally
+            f.Dispose()
+            StopSensor(sensor)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UnitsListSendsTheUnitsAndRelabelsTheRanges()
         Dim sensor = StartSensor("/dev/ttyUSB9")
         Dim f = StartOnPort("/dev/ttyUSB9")
