@@ -41,6 +41,7 @@ Public Module Sensor
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         commerror = 0 : CheckData = 0 : IruModel = 0 : TempCF = 0 : commtest = 0 : SendFlg = 0 : RecFlg = 0
         Array.Clear(recgood, 0, recgood.Length)
+        Array.Clear(parm, 0, parm.Length)
         Array.Clear(CommData, 0, CommData.Length)
         MessageBoxes.Clear()
         If closer Is Nothing Then

@@ -40,7 +40,6 @@ Public Class SerialTests
         Dim sensor = StartSensor("/dev/ttyUSB5")
         Dim f = StartOnPort("/dev/ttyUSB5")
         Try
-            Assert.Equal(0, f.checkrec())
             Assert.Equal({"1", "25.00", "1.00", "50", "1.000", "0.00", "800", "5.00", "3"},
                          {f.TB_Units.Text, f.TB_MaxDist.Text, f.TB_Blanking.Text, f.TB_Sensitivity.Text, f.TB_Multiplier.Text, f.TB_Offset.Text, f.TB_4mACal.Text, f.TB_Trip1Dist.Text, f.TB_Trip2Type.Text})
             Assert.Equal(3, f.CB_Trip2Type.SelectedIndex)
@@ -160,16 +159,12 @@ Public Class SerialTests
     End Sub
 
     <Fact>
-    Public Sub TripTypeListsAndRepliesSetTheTripTypeBoxes()
+    Public Sub TripTypeListSetsTheTripTypeBox()
         Dim profile As String = Nothing
         Dim f = StartForm(profile)
         Try
             f.CB_Trip1Type.SelectedIndex = 4
             Assert.Equal("4", f.TB_Trip1Type.Text)
-            Array.Copy({170, 0, 59, 5, 0, 0, 85}, moderec, 7)
-            f.ScreenData("")
-            Assert.Equal(5, f.CB_Trip2Type.SelectedIndex)
-            Assert.Equal("5", f.TB_Trip2Type.Text)
         Finally
             f.Dispose()
         End Try

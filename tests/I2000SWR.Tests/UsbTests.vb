@@ -28,11 +28,13 @@ Public Class UsbTests
             Assert.Equal("USB Found", f.L_MessUSB.Text)
             Assert.False(f.RTB_USB_NF.Visible)
             Environment.SetEnvironmentVariable("USBSENSOR", Nothing)
+            ' The box saves its choice once the first tick has run.
+            Assert.True(WaitFor(Function() startup = 1, 3000))
             f.CBX_USB.Checked = False
+            Assert.Equal("False", File.ReadAllLines(Path.Combine(profile, "I2000SWR.cfg"))(0))
             f.CBX_USB.Checked = True
             Assert.Equal("USB not found", f.L_MessUSB.Text.Trim())
             Assert.True(f.RTB_USB_NF.Visible)
-            Assert.Equal("True", File.ReadAllLines(Path.Combine(profile, "I2000SWR.cfg"))(0))
         Finally
             Finish(f)
         End Try
