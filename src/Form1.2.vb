@@ -43,10 +43,10 @@ Partial Public Class Form1
             FileClose(1)
 
             CBX_USB.Checked = usb
-            ' Setting SelectedIndex raises SelectedIndexChanged, which saves the config and opens
-            ' the port before loading finishes. At that point the form is still 578 x 565 from the
-            ' resize above, so that size is what gets saved. A saved index past the current port
-            ' list throws here and sends the whole file to the defaults below.
+            ' Setting SelectedIndex raises SelectedIndexChanged, which opens the port before loading
+            ' finishes; it saves the config only after loading, so the saved size stays. A saved
+            ' index past the current port list throws here and sends the whole file to the
+            ' defaults below.
             CB_CommPort.SelectedIndex = comportnumber
 
         Catch ex As Exception
@@ -227,9 +227,8 @@ Partial Public Class Form1
         ' Write first 4 bytes to uart, at b1 get data back
 
         Dim tempdelay As Integer
-        ' This runs before either path, so an empty or non-numeric delay box throws even for
-        ' serial writes.
-        tempdelay = CInt(TB_Delay.Text)
+        ' Only the USB path waits this long. Val gives 0 for an empty or non-numeric delay box.
+        tempdelay = Val(TB_Delay.Text)
 
 
         'Sends data to I2000SW for 'Transmit' section of the RX/TX test area
@@ -335,8 +334,8 @@ Partial Public Class Form1
     ' ============================================================
     Private Sub ComboBox_port_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CB_CommPort.SelectedIndexChanged
         ' The current selection is saved before the port is reopened, so it persists even if
-        ' opening fails.
-        savecfg()
+        ' opening fails; not while Form1_Load sets the saved index (startup is still 0 then).
+        If startup <> 0 Then savecfg()
         Call usbcomm()
         RecFlg = 4
     End Sub
@@ -369,7 +368,7 @@ Partial Public Class Form1
                     SerialPort1.Open()
                     comOpen = SerialPort1.IsOpen         'should return true if com port is open
                     TB_Message.Text = CB_CommPort.Text & " is open."
-                Catch ex As System.IO.IOException
+                Catch ex As Exception
                     TB_Message.Text = CB_CommPort.Text & " is closed."
 
                     comOpen = False

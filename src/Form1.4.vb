@@ -176,12 +176,12 @@ Partial Public Class Form1
                 Next
                 ' Bytes go out one at a time with a 1 ms gap. The whole block is sent a second
                 ' time after a one-second pause.
-                For i As Integer = 0 To comPortIndex
+                For i As Integer = 0 To comPortIndex - 1
                     SerialPort1.Write(comPort, i, 1)
                     DelayMilSec(1)
                 Next
                 DelayMilSec(1000)
-                For i As Integer = 0 To comPortIndex
+                For i As Integer = 0 To comPortIndex - 1
                     SerialPort1.Write(comPort, i, 1)
                     DelayMilSec(1)
                 Next
@@ -196,10 +196,11 @@ Partial Public Class Form1
         green1()
         scnColor = 8
         Exit Sub
-' Any runtime error above lands here, including an overflow in CInt or CByte. The rest of the sub
-' is skipped, so the remaining sends and the state reset at the end do not happen.
+' Any runtime error above lands here; an overflow in CInt or CByte (error 6) is a number too large,
+' any other error shows its own text. The rest of the sub is skipped, so the remaining sends and
+' the state reset at the end do not happen.
 errorhandler:
-        MsgBox(" Number to Large", vbOKOnly, "Error")
+        MsgBox(IIf(Err.Number = 6, " Number to Large", Err.Description), vbOKOnly, "Error")
 
     End Sub
 

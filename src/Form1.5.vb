@@ -500,8 +500,8 @@ Partial Public Class Form1
                 For np = 1 To UBound(buf1)
                     strData = String.Format("{0:X2} ", buf1(np))
                     CommPoint = CommPoint + 1
-                    If CommPt > 511 Then
-                        CommPt = 0
+                    If CommPoint > 511 Then
+                        CommPoint = 0
                     End If
                     CommData(CommPoint) = buf1(np)
                 Next
@@ -510,8 +510,9 @@ Partial Public Class Form1
                 Debug.Write("The attempt to read an Input report has failed")
             End If
         Catch ex As Exception
-            Hid.DisplayException(Name, ex)
-            Throw
+            ' This runs on a thread-pool thread, where a rethrow would end the program, so the
+            ' message is shown on the UI thread instead.
+            BeginInvoke(New Action(Of String, Exception)(AddressOf Hid.DisplayException), Name, ex)
         End Try
 
     End Sub
@@ -683,9 +684,9 @@ Partial Public Class Form1
         ' These IruModel values are combo box indices from CB_ENG_Model, so reordering its items
         ' changes which models show a voltage.
         If IruModel = 12 Or IruModel = 15 Or IruModel = 18 Or IruModel = 21 Or IruModel = 24 Then
-            ' With a trip value of 1 the range is 0–5 V; otherwise it is halved to 0–2.5 V. CDbl
-            ' throws if TB_Sens_Trip is empty or not numeric.
-            If CDbl(TB_Sens_Trip.Text) = 1 Then
+            ' With a trip value of 1 the range is 0–5 V; otherwise it is halved to 0–2.5 V. Val
+            ' gives 0 for an empty or non-numeric TB_Sens_Trip.
+            If Val(TB_Sens_Trip.Text) = 1 Then
                 distma = Format(amp, "0.00")
             Else
                 distma = Format(amp / 2, "0.00")

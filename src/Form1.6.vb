@@ -526,10 +526,9 @@ Partial Public Class Form1
         ' is shown depends on the Sens/Trip box.
         If IruModel = 12 Or IruModel = 15 Or IruModel = 18 Or IruModel = 21 Or IruModel = 24 Then
             L_4mASet.Text = "0 VDC Set Point (0-" & MaxDist & unit & ")"
-            ' The box text is converted to Double for this comparison. "1" selects the 5 V labels
-            ' and any other number selects 2.5 V. Empty or non-numeric text throws
-            ' InvalidCastException.
-            If TB_Sens_Trip.Text = 1.0 Then
+            ' "1" selects the 5 V labels and any other value, empty or non-numeric text too,
+            ' selects 2.5 V.
+            If Val(TB_Sens_Trip.Text) = 1.0 Then
                 L_20mASet.Text = "5 VDC Set Point (0-" & MaxDist & unit & ")"
                 L_20mACal.Text = "5 Volt Calibrate (0-4096)"
             Else
@@ -595,10 +594,12 @@ Partial Public Class Form1
                 mycon.Close()
                 Me.Refresh()
             Catch ex As Exception
-                ' On failure, the exception is dropped and parm keeps whatever it held, possibly
-                ' partly overwritten by the failed read.
+                ' On failure the error is shown and parm is emptied, as before any product was
+                ' loaded, so no stale or partly read values are shown or used for tests.
                 myparmamount = "error"
                 mycon.Close()
+                Array.Clear(parm, 0, parm.Length)
+                MsgBox(ex.Message)
             End Try
             ' P_SenLoaded is only ever made visible here, never hidden.
             If parm(2) <> "" Then

@@ -234,8 +234,8 @@ Partial Public Class Form1
 
         Try
             ' Any failure (missing file, fewer than 26 lines, non-numeric unit or trip type) is
-            ' swallowed by the Catch. Boxes read before the failure keep their new text and
-            ' the rest keep their old text.
+            ' shown by the Catch. Boxes read before the failure keep their new text and the rest
+            ' keep their old text.
             FileOpen(1, fn, OpenMode.Input)
             TB_Units.Text = LineInput(1)
             TB_Blanking.Text = LineInput(1)
@@ -276,9 +276,10 @@ Partial Public Class Form1
             ' which writes the same index back into the text box.
             CB_Trip1Type.SelectedIndex = TB_Trip1Type.Text
             CB_Trip2Type.SelectedIndex = TB_Trip2Type.Text
-        Catch
+        Catch ex As Exception
             ' A short file fails before FileClose above; left open, it would stop every later load.
             FileClose(1)
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region
@@ -299,8 +300,7 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Writes the 26 fields in the order LoadAllValues reads them. Errors are swallowed, so a
-    ''' failed save gives no message.
+    ''' Writes the 26 fields in the order LoadAllValues reads them. A failed save shows its error.
     ''' </summary>
     Public Sub SaveAllValues(ByVal fn As String)
         Dim line As Integer
@@ -362,7 +362,8 @@ Partial Public Class Form1
             line = 2
             PrintLine(line, TB_Trip2Type.Text)
             FileClose(2)
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region

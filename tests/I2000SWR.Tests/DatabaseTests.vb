@@ -34,7 +34,13 @@ Public Class DatabaseTests
             Assert.True(f.P_SenLoaded.Visible)
             Assert.Equal("(IRU-6429)", f.TB_SetupType.Text)
             Assert.Equal({"3", "M2K-6429", "Factory defaults, 0-5 V", "0", "15"}, {parm(0), parm(1), parm(61), parm(62), parm(63)})
+            ' A database that can't be read shows the error and keeps no values of the last product.
+            DatabaseLoc = "/nonexistent/I2000SW.db"
+            f.CB_Product.SelectedIndex = f.CB_Product.FindStringExact("IRU-2003")
+            Assert.Equal("()", f.TB_SetupType.Text)
+            Assert.NotEmpty(MessageBoxes)
         Finally
+            DatabaseLoc = "I2000SW.db"
             f.Dispose()
         End Try
     End Sub

@@ -58,6 +58,8 @@ Public Class SerialTests
         Dim sensor = StartSensor("/dev/ttyUSB6")
         Dim f = StartOnPort("/dev/ttyUSB6")
         Try
+            ' An empty delay box (TX/RX panel) does not stop the polling.
+            f.TB_Delay.Text = "" : f.TB_Milliamp.Text = ""
             Assert.True(WaitFor(Function() f.TB_Milliamp.Text = "Current = 6.67 ma" And f.L_Autosen.Text.StartsWith("Signal"), 3000), f.TB_Milliamp.Text)
             Assert.Equal("Distance = 5.00 feet", f.TB_Distance.Text)
             Assert.Equal("Dist: 5.00 ft", f.TB_DistanceBig.Text)
@@ -82,6 +84,9 @@ Public Class SerialTests
             Assert.True(WaitFor(Function() f.TB_Milliamp.Text = "Voltage = 0.83 VDC", 3000), f.TB_Milliamp.Text)
             Assert.Equal(ColorTranslator.FromOle(&HC0FFC0), f.TB_Distance.BackColor)
             Assert.Equal(Color.LightCyan, f.TB_Temperature.BackColor)
+            ' An empty Max Voltage box reads as 2.5 V.
+            f.TB_Sens_Trip.Text = "" : f.TB_Milliamp.Text = ""
+            Assert.True(WaitFor(Function() f.TB_Milliamp.Text = "Voltage = 0.42 VDC", 3000), f.TB_Milliamp.Text)
         Finally
             f.Dispose()
             StopSensor(sensor)

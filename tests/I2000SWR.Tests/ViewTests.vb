@@ -66,6 +66,9 @@ Public Class ViewTests
                 boxes(i).Text = values(i)
             Next
             Dim file1 = Path.Combine(profile, "parms.txt")
+            f.SaveAllValues(Path.Combine(profile, "missing", "parms.txt"))
+            Assert.NotEmpty(MessageBoxes)
+            MessageBoxes.Clear()
             f.SaveAllValues(file1)
             Assert.Equal(values, File.ReadAllLines(file1))
             f.clearall()
@@ -76,6 +79,7 @@ Public Class ViewTests
             File.WriteAllLines(file1, {"3", "5"})
             f.LoadAllValues(file1)
             Assert.Equal({"3", "5", "12"}, {f.TB_Units.Text, f.TB_Blanking.Text, f.TB_Sensitivity.Text})
+            Assert.NotEmpty(MessageBoxes)
             ' A unit that is not a number stops before the lists are set.
             File.WriteAllLines(file1, {"x"}.Concat(values.Skip(1).Select(Function(v) "9")))
             f.CB_Units.SelectedIndex = -1
@@ -138,6 +142,8 @@ Public Class ViewTests
         Try
             Pump(500)
             f.CB_Units.SelectedIndex = 0
+            ' An empty Max Voltage box gives the 2.5 V labels.
+            f.TB_Sens_Trip.Text = ""
             Dim titles As New List(Of String)
             For i = 0 To f.CB_ENG_Model.Items.Count - 1
                 f.CB_ENG_Model.SelectedIndex = i
