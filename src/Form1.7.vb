@@ -42,12 +42,13 @@ Partial Public Class Form1
             TB_Sens_Trip.Text = 1
         End If
         ' Target distance shown to the technician is the blanking distance plus a margin: 0.05
-        ' below 0.3, otherwise 0.2. For example, blanking 0.5 gives 0.7 ft.
-        dd = CDbl(TB_Blanking.Text)
+        ' below 0.3, otherwise 0.2. For example, blanking 0.5 gives 0.7 ft. Val reads an empty
+        ' box, as with no product loaded, as 0.
+        dd = Val(TB_Blanking.Text)
         If dd < 0.3 Then
-            dd = CDbl(TB_Blanking.Text) + 0.05
+            dd = Val(TB_Blanking.Text) + 0.05
         Else
-            dd = CDbl(TB_Blanking.Text) + 0.2
+            dd = Val(TB_Blanking.Text) + 0.2
         End If
 
         ' Test steps set SendFlg to 1. The send button uses 2 instead.

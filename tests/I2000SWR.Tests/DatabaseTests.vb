@@ -39,6 +39,8 @@ Public Class DatabaseTests
             f.CB_Product.SelectedIndex = f.CB_Product.FindStringExact("IRU-2003")
             Assert.Equal("()", f.TB_SetupType.Text)
             Assert.NotEmpty(MessageBoxes)
+            f.B_HighTest.PerformClick()
+            Assert.Contains("lower than 0.05 feet", f.L_Comments.Text)
         Finally
             DatabaseLoc = "I2000SW.db"
             f.Dispose()
