@@ -480,7 +480,6 @@ Partial Public Class Form1
     Private Sub GetInputReportData(ByVal ar As IAsyncResult)
 
         Static buf(512) As Byte
-        Static CommPt As UInteger
         Dim buf1() As Byte
         Dim strData As String
         Dim np As Int32
