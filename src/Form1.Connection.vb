@@ -332,7 +332,7 @@ Partial Public Class Form1
     ' ============================================================
     'Communication code
     ' ============================================================
-    Private Sub ComboBox_port_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CB_CommPort.SelectedIndexChanged
+    Private Sub CB_CommPort_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CB_CommPort.SelectedIndexChanged
         ' The current selection is saved before the port is reopened, so it persists even if
         ' opening fails; not while Form1_Load sets the saved index (startup is still 0 then).
         If startup <> 0 Then savecfg()

@@ -556,7 +556,7 @@ Partial Public Class Form1
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Product.SelectedIndexChanged
+    Private Sub CB_Product_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Product.SelectedIndexChanged
 
         ' While startup holds 1234, selection changes load nothing. Any other value loads the
         ' selected product.

@@ -195,7 +195,7 @@ Partial Public Class Form1
         P_Wiring.Visible = False
     End Sub
 
-    Private Sub MI_About_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MI_About.Click
+    Private Sub MI_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MI_About.Click
         P_About.BringToFront()
         ' Centres the panel horizontally and places it 100 pixels from the top of the form.
         P_About.Location = New Point((Me.Width / 2) - (P_About.Width / 2), 100)
