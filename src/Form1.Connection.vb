@@ -15,9 +15,6 @@ Partial Public Class Form1
         Me.Size = New Size(578, 565)  ' reduce size of the form
         ' Following determines the com (RS-232) port for the converter
 
-        Dim sCommPortList As Object
-        sCommPortList = SerialPort.GetPortNames
-
         TB_DistanceBig.Location = New Drawing.Point(0, 205)
         P_Wiring.Location = New Drawing.Point(12, 25)
         P_QuickStart.Location = New Drawing.Point(12, 25)
@@ -25,7 +22,7 @@ Partial Public Class Form1
 
         CB_CommPort.Items.Clear()            ' clear the combo box
 
-        CB_CommPort.Items.AddRange(sCommPortList) 'fill the combo box
+        CB_CommPort.Items.AddRange(SerialPort.GetPortNames) 'fill the combo box
 
         Try
 

@@ -563,10 +563,8 @@ Partial Public Class Form1
         If startup = 1234 Then
 
         Else
-            Dim mycheckid1 As String = Nothing
             Dim ts As Integer = 1
             Dim w As Integer = 0
-            Dim myparmamount As String = Nothing
             Dim mycon As Odbc.OdbcConnection = Nothing
             Try
 
@@ -596,7 +594,6 @@ Partial Public Class Form1
             Catch ex As Exception
                 ' On failure the error is shown and parm is emptied, as before any product was
                 ' loaded, so no stale or partly read values are shown or used for tests.
-                myparmamount = "error"
                 mycon.Close()
                 Array.Clear(parm, 0, parm.Length)
                 MsgBox(ex.Message)

@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private d As Byte()
-
     ''' <summary>
     ''' Handles one reply frame. moderec(2) is the reply code, and moderec(3) and moderec(4) are the
     ''' value's high and low bytes. The Case blocks are independent, so any reply order is accepted,

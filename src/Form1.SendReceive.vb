@@ -260,8 +260,7 @@ errorhandler:
 
         ' Up to three more rounds re-request whatever is still missing, and each round runs only
         ' while checkrec still reports a gap.
-        Dim q1 As Integer = checkrec()
-        If q1 = 1 Then
+        If checkrec() = 1 Then
             For cnt = 1 To 59 Step 2
                 If recgood(cnt) = 0 Then
                     WriteSerial(0, CByte(cnt), 0, 0)
@@ -270,8 +269,7 @@ errorhandler:
                 End If
             Next
 
-            Dim q2 As Integer = checkrec()
-            If q2 = 1 Then
+            If checkrec() = 1 Then
                 For cnt = 1 To 59 Step 2
                     If recgood(cnt) = 0 Then
                         WriteSerial(0, CByte(cnt), 0, 0)
@@ -280,8 +278,7 @@ errorhandler:
                     End If
                 Next
 
-                Dim q3 As Integer = checkrec()
-                If q3 = 1 Then
+                If checkrec() = 1 Then
                     For cnt = 1 To 59 Step 2
                         If recgood(cnt) = 0 Then
                             WriteSerial(0, CByte(cnt), 0, 0)

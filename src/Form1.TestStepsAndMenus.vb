@@ -6,9 +6,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private reportCount As UInteger
-    Private reportBuffer() As Byte
-
     Private Delegate Sub ReadInputReportDelegate(ByVal hidHandle As SafeFileHandle, _
         ByVal readHandle As SafeFileHandle, ByVal writeHandle As SafeFileHandle, _
         ByRef myDeviceDetected As Boolean, ByRef readBuffer() As Byte, _
@@ -230,9 +227,6 @@ Partial Public Class Form1
     ''' both methods or every later field shifts by one.
     ''' </summary>
     Public Sub LoadAllValues(ByVal fn As String)
-        Dim line As Integer
-        Dim version, serialNumber, ModelNumber As String
-
         Try
             ' Any failure (missing file, fewer than 26 lines, non-numeric unit or trip type) is
             ' shown by the Catch. Boxes read before the failure keep their new text and the rest
@@ -304,64 +298,34 @@ Partial Public Class Form1
     ''' Writes the 26 fields in the order LoadAllValues reads them. A failed save shows its error.
     ''' </summary>
     Public Sub SaveAllValues(ByVal fn As String)
-        Dim line As Integer
-
         Try
             FileOpen(2, fn, OpenMode.Output)
-            ' line holds the file number passed to PrintLine, not a line count. It must stay 2 to
-            ' match the FileOpen above.
-            line = 2
-            PrintLine(line, TB_Units.Text)
-            line = 2
-            PrintLine(line, TB_Blanking.Text)
-            line = 2
-            PrintLine(line, TB_Sensitivity.Text)
-            line = 2
-            PrintLine(line, TB_Sens_Trip.Text)
-            line = 2
-            PrintLine(line, TB_Pulses.Text)
-            line = 2
-            PrintLine(line, TB_GainC.Text)
-            line = 2
-            PrintLine(line, TB_Average.Text)
-            line = 2
-            PrintLine(line, TB_Window.Text)
-            line = 2
-            PrintLine(line, TB_OOR.Text)
-            line = 2
-            PrintLine(line, TB_SampleRate.Text)
-            line = 2
-            PrintLine(line, TB_Multiplier.Text)
-            line = 2
-            PrintLine(line, TB_Offset.Text)
-            line = 2
-            PrintLine(line, TB_TempComp.Text)
-            line = 2
-            PrintLine(line, TB_MaxDist.Text)
-            line = 2
-            PrintLine(line, TB_ViewNoise.Text)
-            line = 2
-            PrintLine(line, TB_SetNoise.Text)
-            line = 2
-            PrintLine(line, TB_4mASetP.Text)
-            line = 2
-            PrintLine(line, TB_20mASetP.Text)
-            line = 2
-            PrintLine(line, TB_4mACal.Text)
-            line = 2
-            PrintLine(line, TB_20mACal.Text)
-            line = 2
-            PrintLine(line, TB_Trip1Dist.Text)
-            line = 2
-            PrintLine(line, TB_Trip1Wind.Text)
-            line = 2
-            PrintLine(line, TB_Trip1Type.Text)
-            line = 2
-            PrintLine(line, TB_Trip2Dist.Text)
-            line = 2
-            PrintLine(line, TB_Trip2Wind.Text)
-            line = 2
-            PrintLine(line, TB_Trip2Type.Text)
+            PrintLine(2, TB_Units.Text)
+            PrintLine(2, TB_Blanking.Text)
+            PrintLine(2, TB_Sensitivity.Text)
+            PrintLine(2, TB_Sens_Trip.Text)
+            PrintLine(2, TB_Pulses.Text)
+            PrintLine(2, TB_GainC.Text)
+            PrintLine(2, TB_Average.Text)
+            PrintLine(2, TB_Window.Text)
+            PrintLine(2, TB_OOR.Text)
+            PrintLine(2, TB_SampleRate.Text)
+            PrintLine(2, TB_Multiplier.Text)
+            PrintLine(2, TB_Offset.Text)
+            PrintLine(2, TB_TempComp.Text)
+            PrintLine(2, TB_MaxDist.Text)
+            PrintLine(2, TB_ViewNoise.Text)
+            PrintLine(2, TB_SetNoise.Text)
+            PrintLine(2, TB_4mASetP.Text)
+            PrintLine(2, TB_20mASetP.Text)
+            PrintLine(2, TB_4mACal.Text)
+            PrintLine(2, TB_20mACal.Text)
+            PrintLine(2, TB_Trip1Dist.Text)
+            PrintLine(2, TB_Trip1Wind.Text)
+            PrintLine(2, TB_Trip1Type.Text)
+            PrintLine(2, TB_Trip2Dist.Text)
+            PrintLine(2, TB_Trip2Wind.Text)
+            PrintLine(2, TB_Trip2Type.Text)
             FileClose(2)
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -386,7 +386,6 @@ Partial Public Class Form1
         Dim inputReportBuffer() As Byte = Nothing
         Dim Result As Boolean
         Dim Output As Hid.OutputReportViaControlTransfer
-        Dim ar As IAsyncResult
         Dim ReadDataViaInterruptTransfer As Hid.InputReportViaInterruptTransfer
         Dim del As Form1.ReadInputReportDelegate
         ' Nothing is sent or read over USB unless the USB checkbox is ticked; the method returns
@@ -454,7 +453,7 @@ Partial Public Class Form1
                     ' The delegate is passed as the async state so GetInputReportData can recover
                     ' it and call EndInvoke. The read completes on a thread-pool thread, not the
                     ' UI thread.
-                    ar = del.BeginInvoke(hidHandle, readHandle, writeHandle, myDeviceDetected, inputReportBuffer, Result, New AsyncCallback(AddressOf GetInputReportData), del)
+                    del.BeginInvoke(hidHandle, readHandle, writeHandle, myDeviceDetected, inputReportBuffer, Result, New AsyncCallback(AddressOf GetInputReportData), del)
                 Else
                     lstResults.Items.Add("No attempt to read an Input report was made.")
                     lstResults.Items.Add("The HID doesn't have an Input report.")
@@ -479,11 +478,9 @@ Partial Public Class Form1
 
     Private Sub GetInputReportData(ByVal ar As IAsyncResult)
 
-        Static buf(512) As Byte
         Dim buf1() As Byte
-        Dim strData As String
         Dim np As Int32
-        Dim Retries As Boolean
+        Dim success As Boolean
 
         ' *** Retrieve the information returned from EndInvoke:
         ' *** the transfer status and the report data.
@@ -492,12 +489,11 @@ Partial Public Class Form1
         buf1 = Nothing
         Try
             del = CType(ar.AsyncState, Form1.ReadInputReportDelegate)
-            del.EndInvoke(myDeviceDetected, buf1, Retries, ar)
-            If (ar.IsCompleted) And (Retries) Then
+            del.EndInvoke(myDeviceDetected, buf1, success, ar)
+            If (ar.IsCompleted) And (success) Then
                 ' Starts at 1, so byte 0 (the report ID) is not stored. GetInReportData starts at
                 ' 0 and stores it.
                 For np = 1 To UBound(buf1)
-                    strData = String.Format("{0:X2} ", buf1(np))
                     CommPoint = CommPoint + 1
                     If CommPoint > 511 Then
                         CommPoint = 0
@@ -524,7 +520,6 @@ Partial Public Class Form1
         ' thus there will be a dealy of up to 10 MS for data to be sent via USB
         ' USB packets are 64 bytes in length so sending 64 bytes of data will be 1 packet
 
-        Dim Result As Boolean = False
         Dim Output As Hid.OutputReportViaControlTransfer
         ' When no device is known, this call only searches for one and sends nothing, so the
         ' command has to be sent again.
@@ -563,7 +558,7 @@ Partial Public Class Form1
                 End If
                 ' *** Write an Output report via Control Transfer.
                 Output = New Hid.OutputReportViaControlTransfer()
-                Result = Output.Write(OutputReportBuffer, writeHandle)
+                Output.Write(OutputReportBuffer, writeHandle)
             End If
         End If
     End Sub
@@ -577,10 +572,10 @@ Partial Public Class Form1
         Dim strData As String
         Dim inputReportBuffer() As Byte = Nothing
 
-        Dim Retries As Boolean
+        Dim success As Boolean
 
         Try
-            Retries = False
+            success = False
             If Not (myDeviceDetected) Then
                 lstResults.Items.Add("Hid Device Not Found (Send data)")
                 Exit Sub
@@ -593,9 +588,9 @@ Partial Public Class Form1
 
                 ' *** Get an input report.
                 Dim Input As Hid.InputReportViaControlTransfer = New Hid.InputReportViaControlTransfer
-                Input.Read(hidHandle, readHandle, writeHandle, myDeviceDetected, inputReportBuffer, Retries)
+                Input.Read(hidHandle, readHandle, writeHandle, myDeviceDetected, inputReportBuffer, success)
 
-                If (Retries = True) Then
+                If (success = True) Then
                     rstr = ""
                     ' This loop includes byte 0 (the report ID), unlike GetInputReportData.
                     For np = 0 To UBound(inputReportBuffer)
