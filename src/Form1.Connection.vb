@@ -355,9 +355,9 @@ Partial Public Class Form1
 
                 With SerialPort1
                     .PortName = CB_CommPort.Text
-                    .BaudRate = CInt(9600)
+                    .BaudRate = 9600
                     .Parity = Parity.None
-                    .DataBits = CInt(8)
+                    .DataBits = 8
                     .StopBits = StopBits.One
                     .Handshake = Handshake.None
                 End With

@@ -484,8 +484,8 @@ Partial Public Class Form1
     ''' </summary>
     ''' <param name="MaxDistValue"></param>
     ''' <param name="MinDistValue"></param>
-    ''' <param name="MaXCalDistValue"></param>
-    Public Sub unitslabel(ByVal MaxDistValue As Double, ByVal MinDistValue As Double, ByVal MaXCalDistValue As Double)
+    ''' <param name="MaxCalDistValue"></param>
+    Public Sub unitslabel(ByVal MaxDistValue As Double, ByVal MinDistValue As Double, ByVal MaxCalDistValue As Double)
         Dim MaxDist As Double
         Dim MinDist As Double
         Dim MaxCalDist As Double
@@ -496,22 +496,22 @@ Partial Public Class Form1
         If units = 1 Then
             MaxDist = MaxDistValue
             MinDist = MinDistValue
-            MaxCalDist = MaXCalDistValue
+            MaxCalDist = MaxCalDistValue
             unit = "ft"
         End If
         If units = 2 Then
             ' Inches keep fractions. For example, 0.8 ft gives 9.6 in, and 25 ft gives 300 in.
             MaxDist = (MaxDistValue * 12.0)
             MinDist = (MinDistValue * 12.0)
-            MaxCalDist = (MaXCalDistValue * 12.0)
+            MaxCalDist = (MaxCalDistValue * 12.0)
             unit = "in"
         End If
         If units = 3 Then
             ' Millimetres are truncated by Int. For example, 25 ft gives 7620 mm, 0.8 ft gives
             ' 243.84, shown as 243, and 0.25 ft gives 76.2, shown as 76.
-            MaxDist = Int((MaxDistValue * 304.8))
-            MinDist = Int((MinDistValue * 304.8))
-            MaxCalDist = Int((MaXCalDistValue * 304.8))
+            MaxDist = Int((MaxDistValue * MmPerFoot))
+            MinDist = Int((MinDistValue * MmPerFoot))
+            MaxCalDist = Int((MaxCalDistValue * MmPerFoot))
             unit = "mm"
         End If
         L_Blanking.Text = "Blanking (" & MinDist & "-" & MaxDist & unit & ")"

@@ -714,7 +714,7 @@ Partial Public Class Form1
         Else
             EngTest = "1"
         End If
-        If EngTest = 2 Then
+        If EngTest = "2" Then
             EngTest = "0"
             savecfg()
         End If

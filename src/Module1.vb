@@ -21,7 +21,7 @@ Public Module Module1
     Public parm(63) As String
 
     ' One count of the sensor is one millimetre.
-    Private Const MmPerFoot As Double = 304.8
+    Public Const MmPerFoot As Double = 304.8
     Private Const MmPerInch As Double = 25.4
 
     ''' <summary>
