@@ -7,9 +7,9 @@ Partial Public Class Form1
 
 
     Sub iru()
-        ' oemc is cleared on every call, so it stays 1 only while an OEM model (25, 26 or 32) is
+        ' OEMC is cleared on every call, so it stays 1 only while an OEM model (25, 26 or 32) is
         ' selected.
-        oemc = 0
+        OEMC = 0
         ' These are the default ranges, in feet, for any model with no block below. For example,
         ' models 2 and 7 get 30 / 0.8 / 10.
         Dim MaxDist As Double = 30.0
@@ -385,9 +385,9 @@ Partial Public Class Form1
                 MinDist = 1.0
                 MaxCalDist = 10.0
             End If
-            ' The OEM models hide every analog, calibration and trip field and set oemc to 1.
+            ' The OEM models hide every analog, calibration and trip field and set OEMC to 1.
             If IruModel = 25 Or IruModel = 26 Or IruModel = 32 Then
-                oemc = 1
+                OEMC = 1
                 TB_Milliamp.Visible = False
                 TB_20mACal.Visible = False
                 L_20mACal.Visible = False
