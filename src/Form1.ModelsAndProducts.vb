@@ -552,7 +552,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' read fields into string array from Access database using row based on selected product number from box.
+    ''' read fields into string array from the product database using row based on selected product number from box.
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
